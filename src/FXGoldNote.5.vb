@@ -112,13 +112,64 @@ Partial Public Class FXGoldNote
     End Sub
 
 
-    Private Sub 上書き保存SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書き保存SToolStripMenuItem.Click
+    Private Sub 上書き保存SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書き保存SToolStripMenuItem.Click, KouzaToolStripMenuItem.Click
         Dim ans As DialogResult
         ans = MessageBox.Show("データを保存しますか", "口座情報保存", MessageBoxButtons.YesNo)
         ' Only Yes saves; No leaves the file as it was.
         If ans = vbYes Then
             filesave()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' メイン口座・サブ口座１～４を開く: the chosen account's file becomes mainpath, is created if
+    ''' missing, and is read into an emptied account. The menu text without 開く names the account.
+    ''' </summary>
+    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click, ToolStripMenuItem12.Click, ToolStripMenuItem11.Click, ToolStripMenuItem10.Click, ToolStripMenuItem9.Click
+        Dim kouzapath As String = goldenpath
+        If sender Is ToolStripMenuItem12 Then kouzapath = sabukouza1path
+        If sender Is ToolStripMenuItem11 Then kouzapath = sabukouza2path
+        If sender Is ToolStripMenuItem10 Then kouzapath = sabukouza3path
+        If sender Is ToolStripMenuItem9 Then kouzapath = sabukouza4path
+
+        Try        '    新規ファイルの作成
+            Dim fs As New System.IO.FileStream(kouzapath, System.IO.FileMode.OpenOrCreate)
+            fs.Close()
+        Catch ex As Exception
+            MessageBox.Show("ファイルを作成できません", "注意",
+                     MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
+
+        mainpath = kouzapath
+        countclear()
+        ReadFromCSV()
+        PickupFromTable()
+
+        KouzaToolStripMenuItem.Text = "＝ 編集中の" & Replace(sender.Text, "開く", "") & "を保存 ＝"
+
+        goldenCalculation()
+    End Sub
+
+    Private Sub 終了XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了XToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ヘルプHToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプHToolStripMenuItem.Click
+        ' explorer.exe opens a document or an address in the default browser.
+        Process.Start("explorer.exe", System.Windows.Forms.Application.StartupPath & "\" & helpfilename)
+    End Sub
+
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
+        Dim info As System.Reflection.AssemblyName = GetType(FXGoldNote).Assembly.GetName()
+        MessageBox.Show(info.Name & "  バージョン " & info.Version.ToString(), "バージョン情報")
+    End Sub
+
+    ''' <summary>
+    ''' The blog links on the FX tab and the menu item all open the address that the links show.
+    ''' </summary>
+    Private Sub 為替ブログへToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 為替ブログへToolStripMenuItem.Click, Label180.Click, Label181.Click, Label194.Click
+        Process.Start("explorer.exe", Label180.Text)
     End Sub
 
 

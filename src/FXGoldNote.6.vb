@@ -95,7 +95,16 @@ Partial Public Class FXGoldNote
         zarjpyRate = CSng(Val(ComboBox66.Text))
 
     End Sub
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click, Button32.Click
+        goldenCalculation()
+    End Sub
+    ''' <summary>
+    ''' 耐性診断の設定: takes the 破産 and 危険水域 percentages from their boxes and recalculates, so the
+    ''' scenario colours follow them and the next save keeps them.
+    ''' </summary>
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        hasanhyouji = Val(ComboBox64.Text)
+        kikenhyouji = Val(ComboBox65.Text)
         goldenCalculation()
     End Sub
 End Class

@@ -1,0 +1,87 @@
+Imports System.IO
+
+''' <summary>
+''' The account files and the menus: save and read back, main and sub accounts, exit and help.
+''' </summary>
+Public Class AccountTests
+    Implements IDisposable
+
+    Private app As New FormDriver()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        app.Dispose()
+    End Sub
+
+    Private Sub AddUsdjpy(ByVal hundreds As String)
+        app.Enter("ComboBox1", hundreds, "ComboBox2", "0", "ComboBox3", "0", "ComboBox6", "10000")
+        app.Click("Button1")
+    End Sub
+
+    Private Function Lines(ByVal name As String) As String()
+        Return File.ReadAllLines(FormDriver.FilePath(name))
+    End Function
+
+    <Fact>
+    Public Sub SavedAccount_IsReadBackAtTheNextStart()
+        AddUsdjpy("1")
+        app.Enter("TextBox1", "100", "TextBox4", "50")
+        Assert.Equal("データを保存しますか", app.ClickMenu("上書き保存SToolStripMenuItem", DialogResult.Yes))
+        FormDriver.Answer(Sub() app.Form.Close(), DialogResult.No)
+
+        Dim saved As New FXGoldNote()
+        saved.Show()
+        Try
+            Assert.Equal({" 001 100.00×10000"}, CType(saved.Controls.Find("ListBox1", True)(0), ListBox).Items.Cast(Of String)())
+            Assert.Equal("100", saved.Controls.Find("TextBox1", True)(0).Text)
+            Assert.Equal("50", saved.Controls.Find("TextBox4", True)(0).Text)
+        Finally
+            FormDriver.Answer(Sub() saved.Close(), DialogResult.No)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KouzaItem_SavesTheAccountOnlyWhenAnsweredYes()
+        AddUsdjpy("1")
+        Assert.Equal("データを保存しますか", app.ClickMenu("KouzaToolStripMenuItem", DialogResult.No))
+        Assert.Empty(Lines("mainfxaccount.txt"))
+        app.ClickMenu("KouzaToolStripMenuItem", DialogResult.Yes)
+        Assert.Contains("usdjpyposi,100.00010000", Lines("mainfxaccount.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningASubAccountAndBack_KeepsEachAccountInItsOwnFile()
+        AddUsdjpy("1")
+        app.ClickMenu("KouzaToolStripMenuItem", DialogResult.Yes)
+
+        app.ClickMenu("ToolStripMenuItem12")
+        Assert.Equal("＝ 編集中のサブ口座１を保存 ＝", app.Menu("KouzaToolStripMenuItem").Text)
+        Assert.Empty(app.Rows("ListBox1"))
+        Assert.Equal("", app.Find(Of Label)("Label117").Text)
+        AddUsdjpy("2")
+        app.ClickMenu("KouzaToolStripMenuItem", DialogResult.Yes)
+        Assert.Contains("usdjpyposi,200.00010000", Lines("subfx1account.txt"))
+
+        app.ClickMenu("ToolStripMenuItem13")
+        Assert.Equal("＝ 編集中のメイン口座を保存 ＝", app.Menu("KouzaToolStripMenuItem").Text)
+        Assert.Equal({" 001 100.00×10000"}, app.Rows("ListBox1"))
+        Assert.DoesNotContain("usdjpyposi,200.00010000", Lines("mainfxaccount.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub Exit_ClosesTheFormAfterAskingToSave()
+        Assert.Equal("データを保存しますか", app.ClickMenu("終了XToolStripMenuItem", DialogResult.No))
+        Assert.True(app.Form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Help_ShipsItsPageBesideTheProgramAndOpensIt()
+        Dim page As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(FXGoldNote).Assembly.CodeBase).LocalPath), "FXGoldNote.html")
+        Assert.Contains("<title>FXGoldNote ヘルプ</title>", File.ReadAllText(page))
+        Assert.Null(app.ClickMenu("ヘルプHToolStripMenuItem"))
+    End Sub
+
+    <Fact>
+    Public Sub VersionInfo_ShowsTheProgramsNameAndVersion()
+        Assert.Equal("FXGoldNote  バージョン 1.0.0.0", app.ClickMenu("バージョン情報ToolStripMenuItem"))
+    End Sub
+End Class
