@@ -322,6 +322,10 @@ Partial Public Class FXGoldNote
         Label145.Text = ""
         Label146.Text = ""
 
+        Label148.Text = ""
+        Label149.Text = ""
+        Label150.Text = ""
+
         Label75.Text = ""
         Label76.Text = ""
         Label77.Text = ""
@@ -332,6 +336,7 @@ Partial Public Class FXGoldNote
         Label127.BackColor = Color.PaleTurquoise
         Label128.BackColor = Color.PaleTurquoise
         Label129.BackColor = Color.PaleTurquoise
+        Label191.BackColor = Color.PaleTurquoise
 
         usdjpyRate = 0
         audjpyRate = 0

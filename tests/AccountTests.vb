@@ -51,12 +51,19 @@ Public Class AccountTests
     <Fact>
     Public Sub OpeningASubAccountAndBack_KeepsEachAccountInItsOwnFile()
         AddUsdjpy("1")
+        app.Enter("TextBox1", "100", "ComboBox64", "10", "ComboBox65", "5")
+        app.Click("Button31")
+        Assert.Equal("1.000", app.Find(Of Label)("Label148").Text)
+        Assert.Equal(Color.Red, app.Find(Of Label)("Label191").BackColor)
         app.ClickMenu("KouzaToolStripMenuItem", DialogResult.Yes)
 
+        ' The sub account starts empty: no rows, no leverage, no alert.
         app.ClickMenu("ToolStripMenuItem12")
         Assert.Equal("＝ 編集中のサブ口座１を保存 ＝", app.Menu("KouzaToolStripMenuItem").Text)
         Assert.Empty(app.Rows("ListBox1"))
         Assert.Equal("", app.Find(Of Label)("Label117").Text)
+        Assert.Equal("", app.Find(Of Label)("Label148").Text)
+        Assert.Equal(Color.PaleTurquoise, app.Find(Of Label)("Label191").BackColor)
         AddUsdjpy("2")
         app.ClickMenu("KouzaToolStripMenuItem", DialogResult.Yes)
         Assert.Contains("usdjpyposi,200.00010000", Lines("subfx1account.txt"))
