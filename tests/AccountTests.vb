@@ -6,7 +6,7 @@ Imports System.IO
 Public Class AccountTests
     Implements IDisposable
 
-    Private app As New FormDriver()
+    Private ReadOnly app As New FormDriver()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         app.Dispose()
@@ -28,15 +28,11 @@ Public Class AccountTests
         Assert.Equal("データを保存しますか", app.ClickMenu("上書き保存SToolStripMenuItem", DialogResult.Yes))
         FormDriver.Answer(Sub() app.Form.Close(), DialogResult.No)
 
-        Dim saved As New FXGoldNote()
-        saved.Show()
-        Try
-            Assert.Equal({" 001 100.00×10000"}, CType(saved.Controls.Find("ListBox1", True)(0), ListBox).Items.Cast(Of String)())
-            Assert.Equal("100", saved.Controls.Find("TextBox1", True)(0).Text)
-            Assert.Equal("50", saved.Controls.Find("TextBox4", True)(0).Text)
-        Finally
-            FormDriver.Answer(Sub() saved.Close(), DialogResult.No)
-        End Try
+        Using saved As New FormDriver(keepFiles:=True)
+            Assert.Equal({" 001 100.00×10000"}, saved.Rows("ListBox1"))
+            Assert.Equal("100", saved.Find(Of TextBox)("TextBox1").Text)
+            Assert.Equal("50", saved.Find(Of TextBox)("TextBox4").Text)
+        End Using
     End Sub
 
     <Fact>

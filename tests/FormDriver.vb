@@ -12,8 +12,9 @@ Public Class FormDriver
 
     Public ReadOnly Form As FXGoldNote
 
-    Public Sub New()
-        DeleteFiles()
+    ''' <summary>keepFiles opens the program again on the files that an earlier form saved.</summary>
+    Public Sub New(Optional ByVal keepFiles As Boolean = False)
+        If Not keepFiles Then DeleteFiles()
         Form = New FXGoldNote()
         Form.Show()
     End Sub
