@@ -30,8 +30,8 @@ Partial Public Class FXGoldNote
     Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim H As Double   '///////テストロープ//////
-        Dim B As Double
+        Dim H As Decimal   '///////テストロープ//////
+        Dim B As Decimal
         Call comboboxusdjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -91,7 +91,7 @@ Partial Public Class FXGoldNote
     ''' AUDJPY version of the checks and ladder in Button3_Click, without the test ladder.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxaudjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -131,7 +131,7 @@ Partial Public Class FXGoldNote
     ''' EURJPY version of the same checks and ladder.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxeurjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -171,7 +171,7 @@ Partial Public Class FXGoldNote
     ''' NZDJPY version of the same checks and ladder.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxnzdjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -211,7 +211,7 @@ Partial Public Class FXGoldNote
     ''' GBPJPY version of the same checks and ladder.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxgbpjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -251,7 +251,7 @@ Partial Public Class FXGoldNote
     ''' CADJPY version of the same checks and ladder.
     ''' </summary>
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxcadjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -291,7 +291,7 @@ Partial Public Class FXGoldNote
     ''' ZARJPY version of the same checks and ladder. Only the allowed size range differs.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim B As Double
+        Dim B As Decimal
         Call comboboxzarjpyget()
         If position = 0 Then
             MessageBox.Show("ポジション価格が設定されていません")
@@ -509,7 +509,7 @@ Partial Public Class FXGoldNote
                 sw.WriteLine(item)
             Next
         End Using
-        Process.Start("notepad.exe", positionnpath)
+        Process.Start("notepad.exe", """" & positionnpath & """")
     End Sub
     ''' <summary>
     ''' Reads the USDJPY inputs into the shared fields position, currency, nehaba and honsuu. Each

@@ -157,7 +157,7 @@ Partial Public Class FXGoldNote
 
     Private Sub ヘルプHToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプHToolStripMenuItem.Click
         ' explorer.exe opens a document or an address in the default browser.
-        Process.Start("explorer.exe", System.Windows.Forms.Application.StartupPath & "\" & helpfilename)
+        Process.Start("explorer.exe", """" & System.Windows.Forms.Application.StartupPath & "\" & helpfilename & """")
     End Sub
 
     Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
@@ -219,7 +219,8 @@ Partial Public Class FXGoldNote
                 ' Each position is saved as a fixed 12-character value: the rate as "000.00" and
                 ' then the quantity as "000000". For example, 98.5 and 1200 give "098.50001200".
                 ' The loader splits at character 6, so this layout holds only while the rate stays
-                ' below 1000 and the quantity below 1,000,000. The rate is also rounded to two
+                ' below 1000. A ZAR/JPY quantity of 1,000,000 takes 7 digits, and the loader reads
+                ' the ZAR quantity as the rest of the line. The rate is also rounded to two
                 ' decimals.
                 hhaasshh = Format(usdjpyA(l), "000.00") & Format(usdjpyB(l), "000000")
                 sw.WriteLine("usdjpyposi," & hhaasshh)
@@ -403,7 +404,7 @@ Partial Public Class FXGoldNote
                 Case "zarjpyposi"
                     zarjpycount = zarjpycount + 1
                     zarjpyA(zarjpycount) = Val(Mid(goldendata2(yyy), 1, 6))
-                    zarjpyB(zarjpycount) = Val(Mid(goldendata2(yyy), 7, 6))
+                    zarjpyB(zarjpycount) = Val(Mid(goldendata2(yyy), 7))
 
                 Case "eurjpyposi"
                     eurjpycount = eurjpycount + 1

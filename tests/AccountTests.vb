@@ -24,12 +24,16 @@ Public Class AccountTests
     <Fact>
     Public Sub SavedAccount_IsReadBackAtTheNextStart()
         AddUsdjpy("1")
+        ' A ZAR/JPY size of 1,000,000 is saved with seven digits.
+        app.Enter("ComboBox56", "0", "ComboBox55", "0", "ComboBox52", "8", "ComboBox53", "4", "ComboBox54", "5", "ComboBox51", "1000000")
+        app.Click("Button28")
         app.Enter("TextBox1", "100", "TextBox4", "50")
         Assert.Equal("データを保存しますか", app.ClickMenu("上書き保存SToolStripMenuItem", DialogResult.Yes))
         FormDriver.Answer(Sub() app.Form.Close(), DialogResult.No)
 
         Using saved As New FormDriver(keepFiles:=True)
             Assert.Equal({" 001 100.00×10000"}, saved.Rows("ListBox1"))
+            Assert.Equal({" 001   8.45×1000000"}, saved.Rows("ListBox7"))
             Assert.Equal("100", saved.Find(Of TextBox)("TextBox1").Text)
             Assert.Equal("50", saved.Find(Of TextBox)("TextBox4").Text)
         End Using

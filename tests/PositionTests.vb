@@ -51,11 +51,12 @@ Public Class PositionTests
 
     <Fact>
     Public Sub AddLadder_AddsOnePositionPerStepDownFromThePrice()
-        EnterUsdjpy("15025", "10000")
-        app.Enter("ComboBox7", "20", "ComboBox8", "5")
+        ' Three steps of 0.15 from 95.05: on a Double loop the last one fell short of the limit.
+        EnterUsdjpy("09505", "20000")
+        app.Enter("ComboBox7", "15", "ComboBox8", "3")
         Assert.Null(app.Click("Button3"))
-        Assert.Equal({" 001 150.25×10000", " 002 150.05×10000", " 003 149.85×10000", " 004 149.65×10000", " 005 149.45×10000"}, app.Rows("ListBox1"))
-        Assert.Equal("50000", app.Find(Of Label)("Label117").Text)
+        Assert.Equal({" 001  95.05×20000", " 002  94.90×20000", " 003  94.75×20000"}, app.Rows("ListBox1"))
+        Assert.Equal("60000", app.Find(Of Label)("Label117").Text)
     End Sub
 
     <Theory>
