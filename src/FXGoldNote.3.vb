@@ -44,6 +44,7 @@ Partial Public Class FXGoldNote
                      MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
             Me.Close()
+            Exit Sub
         End Try
         ' The data must be loaded before goldenCalculation runs at the end of Load, so the first
         ' figures shown use the saved positions.

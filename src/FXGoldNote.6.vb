@@ -78,6 +78,8 @@ Partial Public Class FXGoldNote
         gbpjpyyakutei = CInt(Val(ComboBox61.Text))
         cadjpyyakutei = CInt(Val(ComboBox62.Text))
         zarjpyyakutei = CInt(Val(ComboBox63.Text))
+        hasanhyouji = CInt(Val(ComboBox64.Text))
+        kikenhyouji = CInt(Val(ComboBox65.Text))
 
         stage1money = CInt(Val(TextBox1.Text))
         stage2money = CInt(Val(TextBox2.Text))
@@ -95,16 +97,7 @@ Partial Public Class FXGoldNote
         zarjpyRate = CSng(Val(ComboBox66.Text))
 
     End Sub
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click, Button32.Click
-        goldenCalculation()
-    End Sub
-    ''' <summary>
-    ''' 耐性診断の設定: takes the 破産 and 危険水域 percentages from their boxes and recalculates, so the
-    ''' scenario colours follow them and the next save keeps them.
-    ''' </summary>
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
-        hasanhyouji = Val(ComboBox64.Text)
-        kikenhyouji = Val(ComboBox65.Text)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click, Button31.Click, Button32.Click
         goldenCalculation()
     End Sub
 End Class

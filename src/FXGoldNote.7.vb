@@ -302,17 +302,16 @@ Partial Public Class FXGoldNote
 
         If stage1money + stage2money + stage3money <> 0 Then
             ' Cost divided by the margin committed up to each stage gives leverage: 10,000,000 yen
-            ' of positions on 100 万円 shows 10.00. The guard checks only the sum of all three
-            ' stages.
-            Label82.Text = Format(jpykansan / (stage1money * 10000), "####0.00")
-            Label81.Text = Format(jpykansan / ((stage1money + stage2money) * 10000), "####0.00")
+            ' of positions on 100 万円 shows 10.00. A ratio whose stages hold no margin is left blank.
+            If stage1money <> 0 Then Label82.Text = Format(jpykansan / (stage1money * 10000), "####0.00") Else Label82.Text = ""
+            If stage1money + stage2money <> 0 Then Label81.Text = Format(jpykansan / ((stage1money + stage2money) * 10000), "####0.00") Else Label81.Text = ""
             Label83.Text = Format(jpykansan / ((stage1money + stage2money + stage3money) * 10000), "####0.00")
         End If
 
         If stage1money + stage2money + stage3money <> 0 Then
             ' These are the same three ratios with three decimals.
-            Label148.Text = Format(jpykansan / (stage1money * 10000), "####0.000")
-            Label149.Text = Format(jpykansan / ((stage1money + stage2money) * 10000), "####0.000")
+            If stage1money <> 0 Then Label148.Text = Format(jpykansan / (stage1money * 10000), "####0.000") Else Label148.Text = ""
+            If stage1money + stage2money <> 0 Then Label149.Text = Format(jpykansan / ((stage1money + stage2money) * 10000), "####0.000") Else Label149.Text = ""
             Label150.Text = Format(jpykansan / ((stage1money + stage2money + stage3money) * 10000), "####0.000")
         End If
 

@@ -57,8 +57,11 @@ Public Class CalculationTests
         app.Enter("ComboBox64", "20")
         app.Click("Button31")
         Assert.Equal(Color.Red, app.Find(Of Label)("Label135").BackColor)
+        ' A threshold entered without 設定 is saved as entered too.
+        app.Enter("ComboBox65", "15")
         app.ClickMenu("上書き保存SToolStripMenuItem", DialogResult.Yes)
         Assert.Contains("hasanhyouji,20", IO.File.ReadAllLines(FormDriver.FilePath("mainfxaccount.txt")))
+        Assert.Contains("kikenhyouji,15", IO.File.ReadAllLines(FormDriver.FilePath("mainfxaccount.txt")))
     End Sub
 
     <Fact>
