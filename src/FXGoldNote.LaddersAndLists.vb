@@ -493,7 +493,7 @@ Partial Public Class FXGoldNote
         Next i
     End Sub
     ''' <summary>
-    ''' テキスト出力: writes the pair's list, row by row as shown, over positionnpath and opens it in
+    ''' テキスト出力: writes the pair's list, row by row as shown, over positionpath and opens it in
     ''' Notepad. The seven buttons differ only in their list.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button6.Click, Button9.Click, Button13.Click, Button17.Click, Button21.Click, Button25.Click
@@ -504,12 +504,12 @@ Partial Public Class FXGoldNote
         If sender Is Button17 Then list = ListBox5
         If sender Is Button21 Then list = ListBox6
         If sender Is Button25 Then list = ListBox7
-        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(positionnpath)
+        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(positionpath)
             For Each item As Object In list.Items
                 sw.WriteLine(item)
             Next
         End Using
-        Process.Start("notepad.exe", """" & positionnpath & """")
+        Process.Start("notepad.exe", """" & positionpath & """")
     End Sub
     ''' <summary>
     ''' Reads the USDJPY inputs into the shared fields position, currency, nehaba and honsuu. Each

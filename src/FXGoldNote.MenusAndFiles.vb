@@ -175,7 +175,7 @@ Partial Public Class FXGoldNote
 
     ''' <summary>
     ''' datakumikomi copies the form values into the fields before writing, so the file matches the
-    ''' screen. The StreamWriter replaces the whole content of Mainpath.
+    ''' screen. The StreamWriter replaces the whole content of mainpath.
     ''' </summary>
     Private Sub filesave()
 
@@ -184,7 +184,7 @@ Partial Public Class FXGoldNote
         datakumikomi()
 
         'そしてデータを書き込む
-        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(Mainpath)
+        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(mainpath)
 
             'スワップレート
             sw.WriteLine("usdjpyswap," & usdjpyswap)
@@ -280,7 +280,7 @@ Partial Public Class FXGoldNote
         g = 0
 
         ' StreamReaderオブジェクトを生成してファイルからデータを読み取る
-        Using sr As New System.IO.StreamReader(Mainpath)
+        Using sr As New System.IO.StreamReader(mainpath)
 
             ' Do...Loop Until tests after the body, so ReadLine runs once even on an empty file.
             ' The Nothing check covers that case.

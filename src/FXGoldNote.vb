@@ -8,7 +8,7 @@ Partial Public Class FXGoldNote
     ''' <summary>
     ''' StartupPath keeps the files beside the program whatever the working directory.
     ''' </summary>
-    Dim positionnpath As String = System.Windows.Forms.Application.StartupPath & "\position.txt"
+    Dim positionpath As String = System.Windows.Forms.Application.StartupPath & "\position.txt"
     Dim hashtable As New System.Collections.Specialized.StringDictionary
     Dim sabukouza1path As String = System.Windows.Forms.Application.StartupPath & "\subfx1account.txt"
     Dim sabukouza2path As String = System.Windows.Forms.Application.StartupPath & "\subfx2account.txt"
