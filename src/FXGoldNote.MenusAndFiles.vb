@@ -222,38 +222,38 @@ Partial Public Class FXGoldNote
                 ' below 1000. A ZAR/JPY quantity of 1,000,000 takes 7 digits, and the loader reads
                 ' the ZAR quantity as the rest of the line. The rate is also rounded to two
                 ' decimals.
-                hhaasshh = Format(usdjpyA(l), "000.00") & Format(usdjpyB(l), "000000")
-                sw.WriteLine("usdjpyposi," & hhaasshh)
+                posidata = Format(usdjpyA(l), "000.00") & Format(usdjpyB(l), "000000")
+                sw.WriteLine("usdjpyposi," & posidata)
             Next
 
             For m As Integer = 1 To audjpycount
-                hhaasshh = Format(audjpyA(m), "000.00") & Format(audjpyB(m), "000000")
-                sw.WriteLine("audjpyposi," & hhaasshh)
+                posidata = Format(audjpyA(m), "000.00") & Format(audjpyB(m), "000000")
+                sw.WriteLine("audjpyposi," & posidata)
             Next
 
             For n As Integer = 1 To eurjpycount
-                hhaasshh = Format(eurjpyA(n), "000.00") & Format(eurjpyB(n), "000000")
-                sw.WriteLine("eurjpyposi," & hhaasshh)
+                posidata = Format(eurjpyA(n), "000.00") & Format(eurjpyB(n), "000000")
+                sw.WriteLine("eurjpyposi," & posidata)
             Next
 
             For o As Integer = 1 To gbpjpycount
-                hhaasshh = Format(gbpjpyA(o), "000.00") & Format(gbpjpyB(o), "000000")
-                sw.WriteLine("gbpjpyposi," & hhaasshh)
+                posidata = Format(gbpjpyA(o), "000.00") & Format(gbpjpyB(o), "000000")
+                sw.WriteLine("gbpjpyposi," & posidata)
             Next
 
             For p As Integer = 1 To nzdjpycount
-                hhaasshh = Format(nzdjpyA(p), "000.00") & Format(nzdjpyB(p), "000000")
-                sw.WriteLine("nzdjpyposi," & hhaasshh)
+                posidata = Format(nzdjpyA(p), "000.00") & Format(nzdjpyB(p), "000000")
+                sw.WriteLine("nzdjpyposi," & posidata)
             Next
 
             For q As Integer = 1 To cadjpycount
-                hhaasshh = Format(cadjpyA(q), "000.00") & Format(cadjpyB(q), "000000")
-                sw.WriteLine("cadjpyposi," & hhaasshh)
+                posidata = Format(cadjpyA(q), "000.00") & Format(cadjpyB(q), "000000")
+                sw.WriteLine("cadjpyposi," & posidata)
             Next
 
             For r As Integer = 1 To zarjpycount
-                hhaasshh = Format(zarjpyA(r), "000.00") & Format(zarjpyB(r), "000000")
-                sw.WriteLine("zarjpyposi," & hhaasshh)
+                posidata = Format(zarjpyA(r), "000.00") & Format(zarjpyB(r), "000000")
+                sw.WriteLine("zarjpyposi," & posidata)
             Next
 
             'レート

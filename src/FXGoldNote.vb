@@ -105,7 +105,7 @@ Partial Public Class FXGoldNote
     Dim CD As Integer
     Dim IndexIndex As Integer
     Dim TestStr As String
-    Dim hhaasshh As String
+    Dim posidata As String
     Dim testA(1000) As Double
     Dim testB(1000) As Integer
     Dim testcount As Integer
