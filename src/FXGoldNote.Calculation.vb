@@ -381,15 +381,15 @@ Partial Public Class FXGoldNote
         ' The loss is taken as a percentage of margin in yen. With zero margin the Double division
         ' gives infinity or NaN instead of throwing, and NaN matches no branch below, so the
         ' colour is left as it was.
-        Dim datToyoEXCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu1 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
         ' Red is tested before gold, so when both thresholds are reached the hasanhyouji colour
         ' wins. The thresholds are positive percentages, compared against a negative loss.
-        If datToyoEXCEL <= -1 * hasanhyouji Then
+        If hasanritu1 <= -1 * hasanhyouji Then
             Label135.BackColor = Color.Red
-        ElseIf datToyoEXCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu1 <= -1 * kikenhyouji Then
             Label135.BackColor = Color.Gold
-        ElseIf datToyoEXCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu1 > -1 * kikenhyouji Then
             Label135.BackColor = Color.PaleTurquoise
         End If
 
@@ -432,13 +432,13 @@ Partial Public Class FXGoldNote
 
         Label143.Text = Format(hasan, " ###,###  万円")
 
-        Dim datToyoE2XCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu2 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
-        If datToyoE2XCEL <= -1 * hasanhyouji Then
+        If hasanritu2 <= -1 * hasanhyouji Then
             Label126.BackColor = Color.Red
-        ElseIf datToyoE2XCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu2 <= -1 * kikenhyouji Then
             Label126.BackColor = Color.Gold
-        ElseIf datToyoE2XCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu2 > -1 * kikenhyouji Then
             Label126.BackColor = Color.PaleTurquoise
         End If
         '・・・・・・・・・・・・・・・・・・・・・・・・・・・
@@ -480,13 +480,13 @@ Partial Public Class FXGoldNote
 
         Label144.Text = Format(hasan, " ###,###  万円")
 
-        Dim datToyoE3XCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu3 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
-        If datToyoE3XCEL <= -1 * hasanhyouji Then
+        If hasanritu3 <= -1 * hasanhyouji Then
             Label127.BackColor = Color.Red
-        ElseIf datToyoE3XCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu3 <= -1 * kikenhyouji Then
             Label127.BackColor = Color.Gold
-        ElseIf datToyoE3XCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu3 > -1 * kikenhyouji Then
             Label127.BackColor = Color.PaleTurquoise
         End If
         '・・・・・・・・・・・・・・・・・・・・・・・・・・・
@@ -528,14 +528,14 @@ Partial Public Class FXGoldNote
 
         Label145.Text = Format(hasan, " ###,###  万円")
 
-        Dim datToyoE4XCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu4 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
-        If datToyoE4XCEL <= -1 * hasanhyouji Then
+        If hasanritu4 <= -1 * hasanhyouji Then
             Label128.BackColor = Color.Red
 
-        ElseIf datToyoE4XCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu4 <= -1 * kikenhyouji Then
             Label128.BackColor = Color.Gold
-        ElseIf datToyoE4XCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu4 > -1 * kikenhyouji Then
             Label128.BackColor = Color.PaleTurquoise
         End If
 
@@ -579,13 +579,13 @@ Partial Public Class FXGoldNote
 
         Label146.Text = Format(hasan, " ###,###  万円")
 
-        Dim datToyoE5XCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu5 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
-        If datToyoE5XCEL <= -1 * hasanhyouji Then
+        If hasanritu5 <= -1 * hasanhyouji Then
             Label129.BackColor = Color.Red
-        ElseIf datToyoE5XCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu5 <= -1 * kikenhyouji Then
             Label129.BackColor = Color.Gold
-        ElseIf datToyoE5XCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu5 > -1 * kikenhyouji Then
             Label129.BackColor = Color.PaleTurquoise
         End If
         '・・・・・・・・・・・・・・・・・・・・・・・・・・・
@@ -631,13 +631,13 @@ Partial Public Class FXGoldNote
 
         Label189.Text = Format(hasan, " ###,###  万円")
 
-        Dim datToyoE6XCEL As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
+        Dim hasanritu6 As Double = ((jpykansanYASUNE - jpykansan) / stageallmoney * 100)
 
-        If datToyoE6XCEL <= -1 * hasanhyouji Then
+        If hasanritu6 <= -1 * hasanhyouji Then
             Label191.BackColor = Color.Red
-        ElseIf datToyoE6XCEL <= -1 * kikenhyouji Then
+        ElseIf hasanritu6 <= -1 * kikenhyouji Then
             Label191.BackColor = Color.Gold
-        ElseIf datToyoE6XCEL > -1 * kikenhyouji Then
+        ElseIf hasanritu6 > -1 * kikenhyouji Then
             Label191.BackColor = Color.PaleTurquoise
         End If
 
