@@ -82,9 +82,9 @@ Partial Public Class FXGoldNote
         ' The selection is saved because listbox1action clears the list. It is restored by row
         ' number, so after re-sorting the same row, not necessarily the same order, is selected.
         ' An index of -1 (nothing selected) is restored as it was.
-        IndexIndex = ListBox1.SelectedIndex
+        selectindex = ListBox1.SelectedIndex
         Call listbox1action()
-        ListBox1.SelectedIndex = IndexIndex
+        ListBox1.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -122,9 +122,9 @@ Partial Public Class FXGoldNote
             audjpyA(audjpycount) = B
             audjpyB(audjpycount) = currency
         Next B
-        IndexIndex = ListBox2.SelectedIndex
+        selectindex = ListBox2.SelectedIndex
         Call listbox2action()
-        ListBox2.SelectedIndex = IndexIndex
+        ListBox2.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -162,9 +162,9 @@ Partial Public Class FXGoldNote
             eurjpyA(eurjpycount) = B
             eurjpyB(eurjpycount) = currency
         Next B
-        IndexIndex = ListBox3.SelectedIndex
+        selectindex = ListBox3.SelectedIndex
         Call listbox3action()
-        ListBox3.SelectedIndex = IndexIndex
+        ListBox3.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -202,9 +202,9 @@ Partial Public Class FXGoldNote
             nzdjpyA(nzdjpycount) = B
             nzdjpyB(nzdjpycount) = currency
         Next B
-        IndexIndex = ListBox4.SelectedIndex
+        selectindex = ListBox4.SelectedIndex
         Call listbox4action()
-        ListBox4.SelectedIndex = IndexIndex
+        ListBox4.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -242,9 +242,9 @@ Partial Public Class FXGoldNote
             gbpjpyA(gbpjpycount) = B
             gbpjpyB(gbpjpycount) = currency
         Next B
-        IndexIndex = ListBox5.SelectedIndex
+        selectindex = ListBox5.SelectedIndex
         Call listbox5action()
-        ListBox5.SelectedIndex = IndexIndex
+        ListBox5.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -282,9 +282,9 @@ Partial Public Class FXGoldNote
             cadjpyA(cadjpycount) = B
             cadjpyB(cadjpycount) = currency
         Next B
-        IndexIndex = ListBox6.SelectedIndex
+        selectindex = ListBox6.SelectedIndex
         Call listbox6action()
-        ListBox6.SelectedIndex = IndexIndex
+        ListBox6.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -324,9 +324,9 @@ Partial Public Class FXGoldNote
             zarjpyA(zarjpycount) = B
             zarjpyB(zarjpycount) = currency
         Next B
-        IndexIndex = ListBox7.SelectedIndex
+        selectindex = ListBox7.SelectedIndex
         Call listbox7action()
-        ListBox7.SelectedIndex = IndexIndex
+        ListBox7.SelectedIndex = selectindex
         Call goldenCalculation()
     End Sub
     ''' <summary>
@@ -342,12 +342,12 @@ Partial Public Class FXGoldNote
                 ' The strict comparison leaves equal prices unswapped, so duplicate prices from
                 ' repeated clicks keep the order they were added in.
                 If usdjpyA(i) < usdjpyA(i + 1) Then
-                    AB = usdjpyA(i)
-                    BC = usdjpyB(i)
+                    tempA = usdjpyA(i)
+                    tempB = usdjpyB(i)
                     usdjpyA(i) = usdjpyA(i + 1)
                     usdjpyB(i) = usdjpyB(i + 1)
-                    usdjpyA(i + 1) = AB
-                    usdjpyB(i + 1) = BC
+                    usdjpyA(i + 1) = tempA
+                    usdjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -368,12 +368,12 @@ Partial Public Class FXGoldNote
         For j = 1 To audjpycount * 2                               ' バブルソート
             For i = 1 To audjpycount - 1
                 If audjpyA(i) < audjpyA(i + 1) Then
-                    AB = audjpyA(i)
-                    BC = audjpyB(i)
+                    tempA = audjpyA(i)
+                    tempB = audjpyB(i)
                     audjpyA(i) = audjpyA(i + 1)
                     audjpyB(i) = audjpyB(i + 1)
-                    audjpyA(i + 1) = AB
-                    audjpyB(i + 1) = BC
+                    audjpyA(i + 1) = tempA
+                    audjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -390,12 +390,12 @@ Partial Public Class FXGoldNote
         For j = 1 To eurjpycount * 2                               ' バブルソート
             For i = 1 To eurjpycount - 1
                 If eurjpyA(i) < eurjpyA(i + 1) Then
-                    AB = eurjpyA(i)
-                    BC = eurjpyB(i)
+                    tempA = eurjpyA(i)
+                    tempB = eurjpyB(i)
                     eurjpyA(i) = eurjpyA(i + 1)
                     eurjpyB(i) = eurjpyB(i + 1)
-                    eurjpyA(i + 1) = AB
-                    eurjpyB(i + 1) = BC
+                    eurjpyA(i + 1) = tempA
+                    eurjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -412,12 +412,12 @@ Partial Public Class FXGoldNote
         For j = 1 To nzdjpycount * 2                               ' バブルソート
             For i = 1 To nzdjpycount - 1
                 If nzdjpyA(i) < nzdjpyA(i + 1) Then
-                    AB = nzdjpyA(i)
-                    BC = nzdjpyB(i)
+                    tempA = nzdjpyA(i)
+                    tempB = nzdjpyB(i)
                     nzdjpyA(i) = nzdjpyA(i + 1)
                     nzdjpyB(i) = nzdjpyB(i + 1)
-                    nzdjpyA(i + 1) = AB
-                    nzdjpyB(i + 1) = BC
+                    nzdjpyA(i + 1) = tempA
+                    nzdjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -434,12 +434,12 @@ Partial Public Class FXGoldNote
         For j = 1 To gbpjpycount * 2                               ' バブルソート
             For i = 1 To gbpjpycount - 1
                 If gbpjpyA(i) < gbpjpyA(i + 1) Then
-                    AB = gbpjpyA(i)
-                    BC = gbpjpyB(i)
+                    tempA = gbpjpyA(i)
+                    tempB = gbpjpyB(i)
                     gbpjpyA(i) = gbpjpyA(i + 1)
                     gbpjpyB(i) = gbpjpyB(i + 1)
-                    gbpjpyA(i + 1) = AB
-                    gbpjpyB(i + 1) = BC
+                    gbpjpyA(i + 1) = tempA
+                    gbpjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -456,12 +456,12 @@ Partial Public Class FXGoldNote
         For j = 1 To cadjpycount * 2                               ' バブルソート
             For i = 1 To cadjpycount - 1
                 If cadjpyA(i) < cadjpyA(i + 1) Then
-                    AB = cadjpyA(i)
-                    BC = cadjpyB(i)
+                    tempA = cadjpyA(i)
+                    tempB = cadjpyB(i)
                     cadjpyA(i) = cadjpyA(i + 1)
                     cadjpyB(i) = cadjpyB(i + 1)
-                    cadjpyA(i + 1) = AB
-                    cadjpyB(i + 1) = BC
+                    cadjpyA(i + 1) = tempA
+                    cadjpyB(i + 1) = tempB
                 End If
             Next i
         Next j
@@ -478,12 +478,12 @@ Partial Public Class FXGoldNote
         For j = 1 To zarjpycount * 2                               ' バブルソート
             For i = 1 To zarjpycount - 1
                 If zarjpyA(i) < zarjpyA(i + 1) Then
-                    AB = zarjpyA(i)
-                    BC = zarjpyB(i)
+                    tempA = zarjpyA(i)
+                    tempB = zarjpyB(i)
                     zarjpyA(i) = zarjpyA(i + 1)
                     zarjpyB(i) = zarjpyB(i + 1)
-                    zarjpyA(i + 1) = AB
-                    zarjpyB(i + 1) = BC
+                    zarjpyA(i + 1) = tempA
+                    zarjpyB(i + 1) = tempB
                 End If
             Next i
         Next j

@@ -250,9 +250,9 @@ Partial Public Class FXGoldNote
         nehaba = 0
         honsuu = 0
         currency = 0
-        AB = 0
-        BC = 0
-        CD = 0
+        tempA = 0
+        tempB = 0
+        deleteindex = 0
 
 ' rirekiクリア
         Dim I As Integer
@@ -372,11 +372,11 @@ Partial Public Class FXGoldNote
 
         ' The selection is saved before the list is rebuilt and put back after it, so the trader
         ' keeps the same row in view.
-        IndexIndex = ListBox1.SelectedIndex
+        selectindex = ListBox1.SelectedIndex
 
         listbox1action()
 
-        ListBox1.SelectedIndex = IndexIndex
+        ListBox1.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -402,11 +402,11 @@ Partial Public Class FXGoldNote
         audjpycount = audjpycount + 1
         audjpyA(audjpycount) = position
         audjpyB(audjpycount) = currency
-        IndexIndex = ListBox2.SelectedIndex
+        selectindex = ListBox2.SelectedIndex
 
         listbox2action()
 
-        ListBox2.SelectedIndex = IndexIndex
+        ListBox2.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -431,11 +431,11 @@ Partial Public Class FXGoldNote
         eurjpycount = eurjpycount + 1
         eurjpyA(eurjpycount) = position
         eurjpyB(eurjpycount) = currency
-        IndexIndex = ListBox3.SelectedIndex
+        selectindex = ListBox3.SelectedIndex
 
         listbox3action()
 
-        ListBox3.SelectedIndex = IndexIndex
+        ListBox3.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -460,11 +460,11 @@ Partial Public Class FXGoldNote
         nzdjpycount = nzdjpycount + 1
         nzdjpyA(nzdjpycount) = position
         nzdjpyB(nzdjpycount) = currency
-        IndexIndex = ListBox4.SelectedIndex
+        selectindex = ListBox4.SelectedIndex
 
         listbox4action()
 
-        ListBox4.SelectedIndex = IndexIndex
+        ListBox4.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -489,11 +489,11 @@ Partial Public Class FXGoldNote
         gbpjpycount = gbpjpycount + 1
         gbpjpyA(gbpjpycount) = position
         gbpjpyB(gbpjpycount) = currency
-        IndexIndex = ListBox5.SelectedIndex
+        selectindex = ListBox5.SelectedIndex
 
         listbox5action()
 
-        ListBox5.SelectedIndex = IndexIndex
+        ListBox5.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -518,11 +518,11 @@ Partial Public Class FXGoldNote
         cadjpycount = cadjpycount + 1
         cadjpyA(cadjpycount) = position
         cadjpyB(cadjpycount) = currency
-        IndexIndex = ListBox6.SelectedIndex
+        selectindex = ListBox6.SelectedIndex
 
         listbox6action()
 
-        ListBox6.SelectedIndex = IndexIndex
+        ListBox6.SelectedIndex = selectindex
         goldenCalculation()
 
     End Sub
@@ -546,10 +546,10 @@ Partial Public Class FXGoldNote
         zarjpycount = zarjpycount + 1
         zarjpyA(zarjpycount) = position
         zarjpyB(zarjpycount) = currency
-        IndexIndex = ListBox7.SelectedIndex
+        selectindex = ListBox7.SelectedIndex
 
         listbox7action()
-        ListBox7.SelectedIndex = IndexIndex
+        ListBox7.SelectedIndex = selectindex
         goldenCalculation()
 
 
@@ -557,30 +557,30 @@ Partial Public Class FXGoldNote
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        CD = 0
-        CD = ListBox1.SelectedIndex
+        deleteindex = 0
+        deleteindex = ListBox1.SelectedIndex
 
         ' SelectedIndex is -1 when nothing is selected, so this exits before any slot is touched.
-        If CD < 0 Then
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
         ' Removal fills the hole with the last entry, then clears the last slot, so slots
         ' 1..usdjpycount stay filled without gaps, but order is not kept. Example: count 3, row 0
         ' removed, slot 1 takes slot 3's price and size, slot 3 becomes 0, count becomes 2.
-        usdjpyA(CD + 1) = usdjpyA(usdjpycount)
-        usdjpyB(CD + 1) = usdjpyB(usdjpycount)
+        usdjpyA(deleteindex + 1) = usdjpyA(usdjpycount)
+        usdjpyB(deleteindex + 1) = usdjpyB(usdjpycount)
 
         usdjpyA(usdjpycount) = 0
         usdjpyB(usdjpycount) = 0
         usdjpycount = usdjpycount - 1
 
-        IndexIndex = ListBox1.SelectedIndex
+        selectindex = ListBox1.SelectedIndex
         listbox1action()
 
         ' The selection moves to the row above the removed one. Removing row 0 gives -1, which
         ' leaves no row selected.
-        ListBox1.SelectedIndex = IndexIndex - 1
+        ListBox1.SelectedIndex = selectindex - 1
 
         goldenCalculation()
 
@@ -589,50 +589,50 @@ Partial Public Class FXGoldNote
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
-        CD = 0
-        CD = ListBox2.SelectedIndex
+        deleteindex = 0
+        deleteindex = ListBox2.SelectedIndex
 
-        If CD < 0 Then
+        If deleteindex < 0 Then
             Exit Sub
 
         End If
 
         ' Same swap-with-last removal as USD/JPY. Order in the AUD/JPY list may change.
-        audjpyA(CD + 1) = audjpyA(audjpycount)
-        audjpyB(CD + 1) = audjpyB(audjpycount)
+        audjpyA(deleteindex + 1) = audjpyA(audjpycount)
+        audjpyB(deleteindex + 1) = audjpyB(audjpycount)
 
         audjpyA(audjpycount) = 0
         audjpyB(audjpycount) = 0
         audjpycount = audjpycount - 1
 
-        IndexIndex = ListBox2.SelectedIndex
+        selectindex = ListBox2.SelectedIndex
         listbox2action()
-        ListBox2.SelectedIndex = IndexIndex - 1
+        ListBox2.SelectedIndex = selectindex - 1
         goldenCalculation()
 
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
-        CD = 0
-        CD = ListBox3.SelectedIndex
+        deleteindex = 0
+        deleteindex = ListBox3.SelectedIndex
 
-        If CD < 0 Then
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
 
         ' Same swap-with-last removal as USD/JPY.
-        eurjpyA(CD + 1) = eurjpyA(eurjpycount)
-        eurjpyB(CD + 1) = eurjpyB(eurjpycount)
+        eurjpyA(deleteindex + 1) = eurjpyA(eurjpycount)
+        eurjpyB(deleteindex + 1) = eurjpyB(eurjpycount)
 
         eurjpyA(eurjpycount) = 0
         eurjpyB(eurjpycount) = 0
         eurjpycount = eurjpycount - 1
 
-        IndexIndex = ListBox3.SelectedIndex
+        selectindex = ListBox3.SelectedIndex
         listbox3action()
-        ListBox3.SelectedIndex = IndexIndex - 1
+        ListBox3.SelectedIndex = selectindex - 1
 
         goldenCalculation()
 
@@ -641,47 +641,47 @@ Partial Public Class FXGoldNote
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
-        CD = 0
-        CD = ListBox4.SelectedIndex
+        deleteindex = 0
+        deleteindex = ListBox4.SelectedIndex
 
-        If CD < 0 Then
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
         ' Same swap-with-last removal as USD/JPY.
-        nzdjpyA(CD + 1) = nzdjpyA(nzdjpycount)
-        nzdjpyB(CD + 1) = nzdjpyB(nzdjpycount)
+        nzdjpyA(deleteindex + 1) = nzdjpyA(nzdjpycount)
+        nzdjpyB(deleteindex + 1) = nzdjpyB(nzdjpycount)
 
         nzdjpyA(nzdjpycount) = 0
         nzdjpyB(nzdjpycount) = 0
         nzdjpycount = nzdjpycount - 1
 
-        IndexIndex = ListBox4.SelectedIndex
+        selectindex = ListBox4.SelectedIndex
         listbox4action()
-        ListBox4.SelectedIndex = IndexIndex - 1
+        ListBox4.SelectedIndex = selectindex - 1
         goldenCalculation()
 
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
-        CD = 0
-        CD = ListBox5.SelectedIndex
-        If CD < 0 Then
+        deleteindex = 0
+        deleteindex = ListBox5.SelectedIndex
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
         ' Same swap-with-last removal as USD/JPY.
-        gbpjpyA(CD + 1) = gbpjpyA(gbpjpycount)
-        gbpjpyB(CD + 1) = gbpjpyB(gbpjpycount)
+        gbpjpyA(deleteindex + 1) = gbpjpyA(gbpjpycount)
+        gbpjpyB(deleteindex + 1) = gbpjpyB(gbpjpycount)
 
         gbpjpyA(gbpjpycount) = 0
         gbpjpyB(gbpjpycount) = 0
         gbpjpycount = gbpjpycount - 1
 
-        IndexIndex = ListBox5.SelectedIndex
+        selectindex = ListBox5.SelectedIndex
         listbox5action()
-        ListBox5.SelectedIndex = IndexIndex - 1
+        ListBox5.SelectedIndex = selectindex - 1
 
         goldenCalculation()
 
@@ -689,23 +689,23 @@ Partial Public Class FXGoldNote
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
-        CD = 0
-        CD = ListBox6.SelectedIndex
-        If CD < 0 Then
+        deleteindex = 0
+        deleteindex = ListBox6.SelectedIndex
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
         ' Same swap-with-last removal as USD/JPY.
-        cadjpyA(CD + 1) = cadjpyA(cadjpycount)
-        cadjpyB(CD + 1) = cadjpyB(cadjpycount)
+        cadjpyA(deleteindex + 1) = cadjpyA(cadjpycount)
+        cadjpyB(deleteindex + 1) = cadjpyB(cadjpycount)
 
         cadjpyA(cadjpycount) = 0
         cadjpyB(cadjpycount) = 0
         cadjpycount = cadjpycount - 1
 
-        IndexIndex = ListBox6.SelectedIndex
+        selectindex = ListBox6.SelectedIndex
         listbox6action()
-        ListBox6.SelectedIndex = IndexIndex - 1
+        ListBox6.SelectedIndex = selectindex - 1
 
         goldenCalculation()
 
@@ -714,24 +714,24 @@ Partial Public Class FXGoldNote
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
 
-        CD = 0
-        CD = ListBox7.SelectedIndex
-        If CD < 0 Then
+        deleteindex = 0
+        deleteindex = ListBox7.SelectedIndex
+        If deleteindex < 0 Then
             Exit Sub
         End If
 
         ' Same swap-with-last removal as USD/JPY. When the last row itself is removed, it is
         ' copied onto itself and then cleared.
-        zarjpyA(CD + 1) = zarjpyA(zarjpycount)
-        zarjpyB(CD + 1) = zarjpyB(zarjpycount)
+        zarjpyA(deleteindex + 1) = zarjpyA(zarjpycount)
+        zarjpyB(deleteindex + 1) = zarjpyB(zarjpycount)
 
         zarjpyA(zarjpycount) = 0
         zarjpyB(zarjpycount) = 0
         zarjpycount = zarjpycount - 1
 
-        IndexIndex = ListBox7.SelectedIndex
+        selectindex = ListBox7.SelectedIndex
         listbox7action()
-        ListBox7.SelectedIndex = IndexIndex - 1
+        ListBox7.SelectedIndex = selectindex - 1
 
         goldenCalculation()
 

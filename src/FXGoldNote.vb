@@ -100,10 +100,10 @@ Partial Public Class FXGoldNote
     Dim swapall As Double
 
     '作業用
-    Dim AB As Double
-    Dim BC As Integer
-    Dim CD As Integer
-    Dim IndexIndex As Integer
+    Dim tempA As Double
+    Dim tempB As Integer
+    Dim deleteindex As Integer
+    Dim selectindex As Integer
     Dim TestStr As String
     Dim posidata As String
     Dim testA(1000) As Double
