@@ -354,10 +354,10 @@ Partial Public Class FXGoldNote
         For i = 1 To usdjpycount
             ' "###.00" always shows two decimals but drops a leading zero, so 0.5 becomes ".50".
             ' PadLeft(7) right-aligns prices below 10000 so the decimal points line up.
-            TestStr = Format(usdjpyA(i), "###.00")
+            positionstr = Format(usdjpyA(i), "###.00")
             ' Index 3, price 149.85 and size 10000 give " 003 149.85×10000". The format " 00#"
             ' pads the index to three digits after a leading space.
-            ListBox1.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & usdjpyB(i))
+            ListBox1.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & usdjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -378,8 +378,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To audjpycount
-            TestStr = Format(audjpyA(i), "###.00")
-            ListBox2.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & audjpyB(i))
+            positionstr = Format(audjpyA(i), "###.00")
+            ListBox2.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & audjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -400,8 +400,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To eurjpycount
-            TestStr = Format(eurjpyA(i), "###.00")
-            ListBox3.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & eurjpyB(i))
+            positionstr = Format(eurjpyA(i), "###.00")
+            ListBox3.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & eurjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -422,8 +422,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To nzdjpycount
-            TestStr = Format(nzdjpyA(i), "###.00")
-            ListBox4.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & nzdjpyB(i))
+            positionstr = Format(nzdjpyA(i), "###.00")
+            ListBox4.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & nzdjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -444,8 +444,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To gbpjpycount
-            TestStr = Format(gbpjpyA(i), "###.00")
-            ListBox5.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & gbpjpyB(i))
+            positionstr = Format(gbpjpyA(i), "###.00")
+            ListBox5.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & gbpjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -466,8 +466,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To cadjpycount
-            TestStr = Format(cadjpyA(i), "###.00")
-            ListBox6.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & cadjpyB(i))
+            positionstr = Format(cadjpyA(i), "###.00")
+            ListBox6.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & cadjpyB(i))
         Next i
     End Sub
     ''' <summary>
@@ -488,8 +488,8 @@ Partial Public Class FXGoldNote
             Next i
         Next j
         For i = 1 To zarjpycount
-            TestStr = Format(zarjpyA(i), "###.00")
-            ListBox7.Items.Add(Format(i, " 00#") & TestStr.PadLeft(7) & "×" & zarjpyB(i))
+            positionstr = Format(zarjpyA(i), "###.00")
+            ListBox7.Items.Add(Format(i, " 00#") & positionstr.PadLeft(7) & "×" & zarjpyB(i))
         Next i
     End Sub
     ''' <summary>

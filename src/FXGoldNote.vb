@@ -104,7 +104,7 @@ Partial Public Class FXGoldNote
     Dim tempB As Integer
     Dim deleteindex As Integer
     Dim selectindex As Integer
-    Dim TestStr As String
+    Dim positionstr As String
     Dim posidata As String
     Dim testA(1000) As Double
     Dim testB(1000) As Integer
