@@ -276,8 +276,8 @@ Partial Public Class FXGoldNote
 
         Dim thisline As String
 
-        ' g counts the lines read and is the upper bound of the loop in PickupFromTable.
-        g = 0
+        ' linecount counts the lines read and is the upper bound of the loop in PickupFromTable.
+        linecount = 0
 
         ' StreamReaderオブジェクトを生成してファイルからデータを読み取る
         Using sr As New System.IO.StreamReader(mainpath)
@@ -293,9 +293,9 @@ Partial Public Class FXGoldNote
                     tok = thisline.Split(cSplit, 2)
                     ' Hashtableに追加
                     hashtable.Item(tok(0)) = tok(1)
-                    g = g + 1
-                    goldendata1(g) = tok(0)
-                    goldendata2(g) = tok(1)
+                    linecount = linecount + 1
+                    goldendata1(linecount) = tok(0)
+                    goldendata2(linecount) = tok(1)
 
 
                 End If
@@ -313,7 +313,7 @@ Partial Public Class FXGoldNote
     Private Sub PickupFromTable()
 
 
-        For yyy As Integer = 1 To g
+        For yyy As Integer = 1 To linecount
 
 
             Select Case goldendata1(yyy)

@@ -112,7 +112,7 @@ Partial Public Class FXGoldNote
     Dim hyoujiyesno As String
 
     '口座ファイルの読み込み（１行ごと、１番から使用）
-    Dim g As Integer
+    Dim linecount As Integer
     Dim goldendata1(7026) As String
     Dim goldendata2(7026) As String
 
