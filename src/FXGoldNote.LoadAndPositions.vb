@@ -59,7 +59,6 @@ Partial Public Class FXGoldNote
         Dim L As Integer
         Dim M As Integer
         Dim N As Integer
-        Dim O As Integer
         ' Digit pickers offer 0 to 9, one list per digit of an entered price.
         For I = 0 To 9
             ComboBox1.Items.Add(I)
